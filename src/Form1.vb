@@ -32,7 +32,7 @@ Public Class Form1
         End If
 
         'Se convierten a variables las cantidades introducidas en la ventana
-        Dim cantidad As Integer = Convert.ToInt32(CAN.Text)
+        Dim cantidad As Integer = Convert.ToInt32(Val(CAN.Text))
 
         'Se inicializa el ProgressBar
         ProgressBar1.Value = 0

@@ -66,11 +66,13 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub InsertsNewKeysWithLinkFields()
+    <Theory>
+    <InlineData("3")>
+    <InlineData("3.0")>
+    Public Sub InsertsNewKeysWithLinkFields(quantity As String)
         Dim table = NewTable()
         Using form = StartForm()
-            Assert.Equal("Finalizado", Insert(form, table, "3"))
+            Assert.Equal("Finalizado", Insert(form, table, quantity))
             Assert.Equal(100, CType(Field(form, "ProgressBar1"), ProgressBar).Value)
         End Using
         Dim rows = Run($"SELECT {table}id, linkfield, seccodeid FROM {table} ORDER BY linkfield")
