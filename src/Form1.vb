@@ -39,48 +39,50 @@ Public Class Form1
         'Se crea el String de conexión
         Dim strconexion As String = "Provider=SLXOLEDB.1;Persist Security Info=True;Initial Catalog=" & CON.Text & ";Data Source=" & SRV.Text & ";User ID=Admin;Password=" & PAS.Text & ";"
         'Se establece la conexión
-        Dim conexion As New OleDbConnection(strconexion)
-        conexion.Open()
+        Using conexion As New OleDbConnection(strconexion)
+            conexion.Open()
 
-        Dim strCmd As New System.Data.OleDb.OleDbCommand("Cmd', 1)", conexion)
+            Using strCmd As New System.Data.OleDb.OleDbCommand("Cmd', 1)", conexion)
 
-        Dim SecCodeId As String = ""
+                Dim SecCodeId As String = ""
 
-        'Se crean las variables necesarias
-        Dim strSQL As New System.Text.StringBuilder
-        Dim i As Integer = 1
+                'Se crean las variables necesarias
+                Dim strSQL As New System.Text.StringBuilder
+                Dim i As Integer = 1
 
-        'Realizamos el Insert!
-        Do While i <= cantidad
-            strSQL.Length = 0
-            strSQL.Capacity = 0
+                'Realizamos el Insert!
+                Do While i <= cantidad
+                    strSQL.Length = 0
+                    strSQL.Capacity = 0
 
-            strSQL.Append("INSERT INTO ").Append(TAB.Text).Append("(").Append(TAB.Text).Append("ID,").Append(CAM.Text)
+                    strSQL.Append("INSERT INTO ").Append(TAB.Text).Append("(").Append(TAB.Text).Append("ID,").Append(CAM.Text)
 
-            If CheckBox1.Checked Then
-                strSQL.Append(",SECCODEID")
-            End If
+                    If CheckBox1.Checked Then
+                        strSQL.Append(",SECCODEID")
+                    End If
 
-            strSQL.Append(") VALUES ('").Append(GetId(TAB.Text, conexion)).Append("','SLXKey").Append(i.ToString).Append("'")
+                    strSQL.Append(") VALUES ('").Append(GetId(TAB.Text, conexion)).Append("','SLXKey").Append(i.ToString).Append("'")
 
-            If CheckBox1.Checked Then
-                strSQL.Append(",'").Append(Me.SECCODEID.Text.Replace("'", "''")).Append("'")
-            End If
+                    If CheckBox1.Checked Then
+                        strSQL.Append(",'").Append(Me.SECCODEID.Text.Replace("'", "''")).Append("'")
+                    End If
 
-            strSQL.Append(")")
+                    strSQL.Append(")")
 
-            strCmd.CommandText = strSQL.ToString
-            strCmd.ExecuteNonQuery()
-            ProgressBar1.Value = Convert.ToInt16(((i * 100) / cantidad))
-            i = i + 1
-        Loop
-        'Se realiza la notificación de que se ha terminado
-        ProgressBar1.Value = 100
-        MsgBox("Proceso Finalizado", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, "Finalizado")
-        'Se cierra la conexión y se liberan los recurso utilizados
-        conexion.Close()
-        conexion.Dispose()
-        strCmd.Dispose()
+                    strCmd.CommandText = strSQL.ToString
+                    strCmd.ExecuteNonQuery()
+                    ProgressBar1.Value = Convert.ToInt16(((i * 100) / cantidad))
+                    i = i + 1
+                Loop
+                'Se realiza la notificación de que se ha terminado
+                ProgressBar1.Value = 100
+                MsgBox("Proceso Finalizado", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, "Finalizado")
+                'Se cierra la conexión y se liberan los recurso utilizados
+                conexion.Close()
+                conexion.Dispose()
+                strCmd.Dispose()
+            End Using
+        End Using
         Exit Sub
         MsgBox("FFFF")
         Resume Next
