@@ -44,8 +44,6 @@ Public Class Form1
 
             Using strCmd As New System.Data.OleDb.OleDbCommand("Cmd', 1)", conexion)
 
-                Dim SecCodeId As String = ""
-
                 'Se crean las variables necesarias
                 Dim strSQL As New System.Text.StringBuilder
                 Dim i As Integer = 1
