@@ -69,7 +69,7 @@ Public Class Form1
 
                     strCmd.CommandText = strSQL.ToString
                     strCmd.ExecuteNonQuery()
-                    ProgressBar1.Value = Convert.ToInt16(((i * 100) / cantidad))
+                    ProgressBar1.Value = CInt(i * 100 / cantidad)
                     i = i + 1
                 Loop
                 'Se realiza la notificación de que se ha terminado
