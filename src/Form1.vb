@@ -76,9 +76,6 @@ Public Class Form1
                 ProgressBar1.Value = 100
                 MsgBox("Proceso Finalizado", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.YesNo, "Finalizado")
                 'Se cierra la conexión y se liberan los recurso utilizados
-                conexion.Close()
-                conexion.Dispose()
-                strCmd.Dispose()
             End Using
         End Using
         Exit Sub
